@@ -1,0 +1,34 @@
+Option Strict On
+Option Explicit On 
+Imports Microsoft.VisualBasic
+Imports System
+Imports System.Windows.Forms
+Imports System.Drawing
+
+''' <summary>
+''' Flat, bold Arial 9 check box whose text turns white while hovered.
+''' </summary>
+Public Class clsCheckBox
+    Inherits CheckBox
+
+#Region "Mouse Events"
+    Protected Overrides Sub OnMouseEnter(ByVal eventargs As System.EventArgs)
+        MyBase.ForeColor = Color.White
+    End Sub
+
+    Protected Overrides Sub OnMouseLeave(ByVal eventargs As System.EventArgs)
+        ' Always resets to black, whatever ForeColor was set in the designer.
+        MyBase.ForeColor = Color.Black
+    End Sub
+#End Region
+
+#Region "Constructor"
+    Public Sub New()
+        MyBase.FlatStyle = Windows.Forms.FlatStyle.Flat
+        Dim myfontstyle As New FontStyle()
+        myfontstyle = FontStyle.Bold
+        MyBase.Font = New Font("Arial", 9, myfontstyle)
+    End Sub
+#End Region
+
+End Class

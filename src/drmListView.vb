@@ -1,0 +1,23 @@
+Option Strict On
+Option Explicit On 
+Imports Microsoft.VisualBasic
+
+Imports System.Drawing
+
+''' <summary>
+''' List view with a single-line border and bold Arial 9.
+''' </summary>
+Public Class drmListView
+    Inherits ListView
+
+#Region " Constructor "
+    Public Sub New()
+        MyBase.New()
+        MyBase.BorderStyle = BorderStyle.FixedSingle
+        Dim myfontstyle As New FontStyle()
+        myfontstyle = FontStyle.Bold
+        MyBase.Font = New Font("Arial", 9, myfontstyle)
+    End Sub
+#End Region
+
+End Class

@@ -1,0 +1,22 @@
+Option Strict On
+Option Explicit On 
+Imports Microsoft.VisualBasic
+
+Imports System.Drawing
+
+''' <summary>
+''' Numeric up-down fixed to bold Arial 9.
+''' </summary>
+Public Class drmNumericUpDown
+    Inherits NumericUpDown
+
+#Region " Constructor "
+    Public Sub New()
+        MyBase.New()
+        Dim myfontstyle As New FontStyle()
+        myfontstyle = FontStyle.Bold
+        MyBase.Font = New Font("Arial", 9, myfontstyle)
+    End Sub
+#End Region
+
+End Class

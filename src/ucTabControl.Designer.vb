@@ -1,0 +1,19 @@
+Partial Class ucTabControl
+    Inherits System.Windows.Forms.TabControl
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso (components IsNot Nothing) Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+
+        Me.SetStyle(ControlStyles.UserPaint, True)
+    End Sub
+End Class
