@@ -119,7 +119,7 @@ Partial Friend Class ucTitleBar
     End Sub
 
     Private Overloads Declare Function ReleaseCapture Lib "user32" Alias "ReleaseCapture" () As Integer
-    Private Overloads Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Object) As Integer
+    Private Overloads Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     Private Overloads Declare Function SetWindowText Lib "user32" Alias "SetWindowTextA" (ByVal hwnd As Integer, ByVal lpString As String) As Integer
 
     Private Sub lblTitle_TextChanged( _
