@@ -1,4 +1,12 @@
 Public Class MessageBoxTests
+    Implements IDisposable
+
+    Private ReadOnly m_objWizard As frmWizard = StartWizard()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        m_objWizard.Close()
+    End Sub
+
     <Fact>
     Public Sub K1MsgBoxReturnsTheButtonClicked()
         Answer("btnNo")
