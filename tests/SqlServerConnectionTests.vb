@@ -1,0 +1,78 @@
+<Collection("SqlServer")>
+Public Class SqlServerConnectionTests
+    Implements IDisposable
+
+    Private ReadOnly m_objServer As SqlServerFixture
+    Private ReadOnly m_objWizard As frmWizard = StartWizard()
+    Private ReadOnly m_objStep As ucConnection = CType(m_objWizard.panControl.Controls(0), ucConnection)
+
+    Public Sub New(ByVal objServer As SqlServerFixture)
+        m_objServer = objServer
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        m_objWizard.Close()
+    End Sub
+
+    Private Sub Enter(ByVal strServer As String, ByVal strDatabase As String, ByVal strPassword As String)
+        m_objStep.txtServer.Text = strServer
+        m_objStep.txtDatabase.Text = strDatabase
+        m_objStep.txtUserName.Text = SqlServerFixture.cUSER
+        m_objStep.txtPassword.Text = strPassword
+    End Sub
+
+    <Fact>
+    Public Sub TestWithTheRightLoginSaysTheConnectionIsValid()
+        Enter(m_objServer.Server, "K1", SqlServerFixture.cPASSWORD)
+        Answer()
+        m_objStep.btnTest.PerformClick()
+        Assert.Equal("The connection is valid.", Seen.Single().Text)
+    End Sub
+
+    <Fact>
+    Public Sub TestWithNoServerAsksForOne()
+        Enter("", "K1", SqlServerFixture.cPASSWORD)
+        Answer()
+        m_objStep.btnTest.PerformClick()
+        Assert.Equal("Please enter a server.", Seen.Single().Text)
+        Assert.Same(m_objStep.txtServer, m_objStep.ActiveControl)
+    End Sub
+
+    <Fact>
+    Public Sub TestShowsTheServersMessageAndFocusesTheFieldAtFault()
+        Enter(m_objServer.Server, "K1", "wrong")
+        Answer()
+        m_objStep.btnTest.PerformClick()
+        Assert.StartsWith("Login failed for user 'k1'.", Seen.Single().Text)
+        Assert.Same(m_objStep.txtUserName, m_objStep.ActiveControl)
+
+        Enter(m_objServer.Server, "NoSuchDatabase", SqlServerFixture.cPASSWORD)
+        Answer()
+        m_objStep.btnTest.PerformClick()
+        Assert.StartsWith("Cannot open database ""NoSuchDatabase"" requested by the login.", Seen.Single().Text)
+        Assert.Same(m_objStep.txtDatabase, m_objStep.ActiveControl)
+
+        Dim objFree As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        objFree.Start()
+        Dim intPort As Integer = CType(objFree.LocalEndpoint, Net.IPEndPoint).Port
+        objFree.Stop()
+        Enter("127.0.0.1," & intPort, "K1", SqlServerFixture.cPASSWORD)
+        Answer()
+        m_objStep.btnTest.PerformClick()
+        Assert.NotEqual("The connection is valid.", Seen.Single().Text)
+        Assert.NotEmpty(Seen.Single().Text)
+    End Sub
+
+    <Fact>
+    Public Sub NextHandsTheSqlServerConnectionToTheWizard()
+        Enter(m_objServer.Server, "K1", SqlServerFixture.cPASSWORD)
+        Answer()
+        m_objWizard.btnNext.PerformClick()
+        Assert.Empty(Seen)
+        Assert.IsType(Of ucReport)(m_objWizard.panControl.Controls(0))
+        Assert.IsType(Of clsDB_SqlServer)(m_objWizard.K1Database)
+        Assert.Equal(m_objServer.ConnectionString(), m_objWizard.K1Database.ConnectionString)
+        Assert.True(m_objWizard.btnPrev.Visible And m_objWizard.btnDone.Visible)
+        Assert.False(m_objWizard.btnNext.Visible Or m_objWizard.btnExit.Visible)
+    End Sub
+End Class
