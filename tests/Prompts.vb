@@ -20,8 +20,22 @@ Public Module Prompts
     End Function
 
     ''' <summary>
-    ''' Each prompt shown from now on is recorded and answered with the next button name given;
-    ''' once they run out, a prompt is closed with the first of its buttons.
+    ''' Fills in the connection step as a user would and presses Next.
+    ''' </summary>
+    Public Sub Connect(ByVal objWizard As frmWizard, ByVal blnOracle As Boolean, ByVal strServer As String, ByVal strDatabase As String, ByVal strUser As String, ByVal strPassword As String)
+        Dim objStep As ucConnection = CType(objWizard.panControl.Controls(0), ucConnection)
+        If blnOracle Then objStep.optOracle.PerformClick()
+        objStep.txtServer.Text = strServer
+        objStep.txtDatabase.Text = strDatabase
+        objStep.txtUserName.Text = strUser
+        objStep.txtPassword.Text = strPassword
+        objWizard.btnNext.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Each prompt shown from now on is recorded and answered with the next button name given
+    ''' (for a system dialog, Cancel or else its accept button); once they run out, a prompt is
+    ''' closed with the first of its buttons.
     ''' </summary>
     Public Sub Answer(ParamArray strButtons() As String)
         Seen.Clear()
@@ -30,16 +44,29 @@ Public Module Prompts
     End Sub
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_objTimer.Tick
-        Dim objBox As frmMessageBox = Application.OpenForms.OfType(Of frmMessageBox)().FirstOrDefault(Function(f) f.Visible)
-        If objBox Is Nothing Then Return
-        Dim colButtons = {objBox.btnOK, objBox.btnCancel, objBox.btnYes, objBox.btnNo, objBox.btnViewLog}.Where(Function(b) b.Visible)
-        Seen.Add(New Prompt With {.Text = objBox.lblMessage.Text, .Title = objBox.UcTitleBar1.Title,
-                                  .Buttons = String.Join(",", colButtons.Select(Function(b) b.Text))})
-        If m_colAnswers.Count > 0 Then
-            colButtons.First(Function(b) b.Name = m_colAnswers.Peek()).PerformClick()
-            m_colAnswers.Dequeue()
+        Dim objForm As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal)
+        Dim strAnswer As String = If(m_colAnswers.Count > 0, m_colAnswers.Peek(), Nothing)
+        Dim objBox As frmMessageBox = TryCast(objForm, frmMessageBox)
+        If objForm Is Nothing Then
+            Return
+        ElseIf objBox Is Nothing Then
+            ' A dialog of the system's, such as Save As: its accept button, or Cancel when so answered.
+            Seen.Add(New Prompt With {.Text = objForm.Text})
+            CType(If(strAnswer = "Cancel", objForm.CancelButton, objForm.AcceptButton), Button).PerformClick()
         Else
-            colButtons.First().PerformClick()
+            Dim colButtons = {objBox.btnOK, objBox.btnCancel, objBox.btnYes, objBox.btnNo, objBox.btnViewLog}.Where(Function(b) b.Visible)
+            Seen.Add(New Prompt With {.Text = objBox.lblMessage.Text, .Title = objBox.UcTitleBar1.Title,
+                                      .Buttons = String.Join(",", colButtons.Select(Function(b) b.Text))})
+            If strAnswer Is Nothing Then
+                colButtons.First().PerformClick()
+            Else
+                colButtons.First(Function(b) b.Name = strAnswer).PerformClick()
+            End If
         End If
+        If Not strAnswer Is Nothing Then m_colAnswers.Dequeue()
+    End Sub
+
+    Public Sub ClickPicture(ByVal objPicture As PictureBox)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objPicture, {EventArgs.Empty})
     End Sub
 End Module

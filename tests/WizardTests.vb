@@ -38,8 +38,4 @@ Public Class WizardTests
             objWizard.Close()
         End Try
     End Sub
-
-    Private Sub ClickPicture(ByVal objPicture As PictureBox)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objPicture, {EventArgs.Empty})
-    End Sub
 End Class
