@@ -13,6 +13,7 @@ Public Module Prompts
     Private WithEvents m_objTimer As New Timer With {.Interval = 50}
 
     Public Function StartWizard() As frmWizard
+        Answer()
         m_objFormWizard = New frmWizard()
         m_objFormWizard.Show()
         Application.DoEvents()
@@ -44,15 +45,17 @@ Public Module Prompts
     End Sub
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_objTimer.Tick
-        Dim objForm As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal)
+        Dim objForm As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
         Dim strAnswer As String = If(m_colAnswers.Count > 0, m_colAnswers.Peek(), Nothing)
         Dim objBox As frmMessageBox = TryCast(objForm, frmMessageBox)
         If objForm Is Nothing Then
             Return
         ElseIf objBox Is Nothing Then
-            ' A dialog of the system's, such as Save As: its accept button, or Cancel when so answered.
+            ' A dialog of the system's, such as Save As: its accept button, or Cancel when so answered;
+            ' one with neither is closed.
             Seen.Add(New Prompt With {.Text = objForm.Text})
-            CType(If(strAnswer = "Cancel", objForm.CancelButton, objForm.AcceptButton), Button).PerformClick()
+            Dim objButton As Button = CType(If(strAnswer = "Cancel", objForm.CancelButton, objForm.AcceptButton), Button)
+            If objButton Is Nothing Then objForm.Close() Else objButton.PerformClick()
         Else
             Dim colButtons = {objBox.btnOK, objBox.btnCancel, objBox.btnYes, objBox.btnNo, objBox.btnViewLog}.Where(Function(b) b.Visible)
             Seen.Add(New Prompt With {.Text = objBox.lblMessage.Text, .Title = objBox.UcTitleBar1.Title,

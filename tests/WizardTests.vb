@@ -3,6 +3,7 @@ Public Class WizardTests
     Public Sub StartOpensOnTheConnectionStep()
         Dim objWizard As frmWizard = StartWizard()
         Try
+            Assert.Empty(Seen)
             Assert.IsType(Of ucConnection)(objWizard.panControl.Controls(0))
             Assert.Equal("Verify that the database connection is correct.  You can also change the connection at this stage.", objWizard.lblHeadingText.Text)
             Assert.Equal("TORMEVEL Recfind2K1 Report Module 1.4", objWizard.UcTitleBar1.Title)
