@@ -1,6 +1,6 @@
 /* Native stand-in for the three user32.dll calls of ucTitleBar; Windows DLLs can't be had
    under Mono on Linux. Each call is accepted and does nothing: the window title is drawn by
-   the title bar itself, and dragging the window by its title is left to the window manager. */
+   the title bar itself, and dragging the title does not move the window. */
 
 int ReleaseCapture(void)
 {
