@@ -1,11 +1,5 @@
 Public Class MessageBoxTests
-    Implements IDisposable
-
-    Private ReadOnly m_objWizard As frmWizard = StartWizard()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        m_objWizard.Close()
-    End Sub
+    Inherits WizardTest
 
     <Fact>
     Public Sub K1MsgBoxReturnsTheButtonClicked()

@@ -1,22 +1,16 @@
 Public Class OracleTests
-    Implements IClassFixture(Of OracleFixture), IDisposable
+    Inherits WizardTest
+    Implements IClassFixture(Of OracleFixture)
 
     Private ReadOnly m_objOracle As OracleFixture
-    Private ReadOnly m_objWizard As frmWizard = StartWizard()
     Private ReadOnly m_objStep As ucConnection = CType(m_objWizard.panControl.Controls(0), ucConnection)
 
     Public Sub New(ByVal objOracle As OracleFixture)
         m_objOracle = objOracle
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        m_objWizard.Close()
-    End Sub
-
     Private Function TestShows(ByVal strService As String, ByVal strPassword As String) As String
-        m_objStep.txtServer.Text = strService
-        m_objStep.txtUserName.Text = OracleFixture.cUSER
-        m_objStep.txtPassword.Text = strPassword
+        Enter(m_objStep, strService, "", OracleFixture.cUSER, strPassword)
         Answer()
         m_objStep.btnTest.PerformClick()
         Return Seen.Single().Text

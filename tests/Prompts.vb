@@ -1,6 +1,19 @@
 ' Helpers the window tests share: the wizard shown as Sub Main shows it, and a timer that
 ' answers the program's modal prompts the way a user would, by clicking their buttons.
 
+''' <summary>
+''' A test that runs with the wizard shown as Sub Main shows it; the wizard is closed after it.
+''' </summary>
+Public MustInherit Class WizardTest
+    Implements IDisposable
+
+    Protected ReadOnly m_objWizard As frmWizard = StartWizard()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        m_objWizard.Close()
+    End Sub
+End Class
+
 Public Class Prompt
     Public Text As String
     Public Title As String
@@ -20,16 +33,20 @@ Public Module Prompts
         Return m_objFormWizard
     End Function
 
+    Public Sub Enter(ByVal objStep As ucConnection, ByVal strServer As String, ByVal strDatabase As String, ByVal strUser As String, ByVal strPassword As String)
+        objStep.txtServer.Text = strServer
+        objStep.txtDatabase.Text = strDatabase
+        objStep.txtUserName.Text = strUser
+        objStep.txtPassword.Text = strPassword
+    End Sub
+
     ''' <summary>
     ''' Fills in the connection step as a user would and presses Next.
     ''' </summary>
     Public Sub Connect(ByVal objWizard As frmWizard, ByVal blnOracle As Boolean, ByVal strServer As String, ByVal strDatabase As String, ByVal strUser As String, ByVal strPassword As String)
         Dim objStep As ucConnection = CType(objWizard.panControl.Controls(0), ucConnection)
         If blnOracle Then objStep.optOracle.PerformClick()
-        objStep.txtServer.Text = strServer
-        objStep.txtDatabase.Text = strDatabase
-        objStep.txtUserName.Text = strUser
-        objStep.txtPassword.Text = strPassword
+        Enter(objStep, strServer, strDatabase, strUser, strPassword)
         objWizard.btnNext.PerformClick()
     End Sub
 

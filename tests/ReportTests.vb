@@ -1,18 +1,13 @@
 <Collection("SqlServer")>
 Public Class ReportTests
-    Implements IDisposable
+    Inherits WizardTest
 
     Private ReadOnly m_objServer As SqlServerFixture
-    Private ReadOnly m_objWizard As frmWizard = StartWizard()
     Private ReadOnly m_strDatabase As String
 
     Public Sub New(ByVal objServer As SqlServerFixture)
         m_objServer = objServer
         m_strDatabase = objServer.NewDatabase()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        m_objWizard.Close()
     End Sub
 
     Private ReadOnly Property DatabaseFile As String
@@ -22,13 +17,19 @@ Public Class ReportTests
     End Property
 
     ''' <summary>
-    ''' Connects the wizard to this test's database, moves on to the Report step and creates the
-    ''' report, answering its prompts as given.
+    ''' Connects the wizard to this test's database and moves on to the Report step.
     ''' </summary>
-    Private Function CreateReport(ParamArray strAnswers() As String) As ucReport
+    Private Function ConnectToReport() As ucReport
         Answer()
         Connect(m_objWizard, False, m_objServer.Server, m_strDatabase, SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
-        Dim objReport As ucReport = CType(m_objWizard.panControl.Controls(0), ucReport)
+        Return CType(m_objWizard.panControl.Controls(0), ucReport)
+    End Function
+
+    ''' <summary>
+    ''' Goes on to the Report step and creates the report, answering its prompts as given.
+    ''' </summary>
+    Private Function CreateReport(ParamArray strAnswers() As String) As ucReport
+        Dim objReport As ucReport = ConnectToReport()
         Answer(strAnswers)
         objReport.btnCreateReport.PerformClick()
         Return objReport
@@ -45,36 +46,32 @@ Public Class ReportTests
 
     <Fact>
     Public Sub CreateReportNotesWhatIsMissingAndGoesOn()
-        Dim strReport As String = CreateReport("btnNo").txtReport.Text
-        Assert.StartsWith("No databases were imported from RecFind." & vbCrLf & vbCrLf & "All RecFind Databases" & vbCrLf & vbTab & "Box Profiles: 0", strReport)
-        Assert.Contains("There are currently no MetadataProfile Types defined in TORMEVEL.", strReport)
+        Dim objReport As ucReport = CreateReport("btnNo")
+        Assert.StartsWith("No databases were imported from RecFind." & vbCrLf & vbCrLf & "All RecFind Databases" & vbCrLf & vbTab & "Box Profiles: 0", objReport.txtReport.Text)
+        Assert.Contains("There are currently no MetadataProfile Types defined in TORMEVEL.", objReport.txtReport.Text)
 
         ReportData.Seed(DatabaseFile, New clsDB_SqlServer(clsDatabaseBase.enumDatabaseType.SQLServer, ""))
         Database.Run(DatabaseFile, "DROP TABLE i_FileFolder")
         Database.Run(DatabaseFile, "DROP TABLE i_Box")
         Answer("btnNo")
-        CType(m_objWizard.panControl.Controls(0), ucReport).btnCreateReport.PerformClick()
-        strReport = CType(m_objWizard.panControl.Controls(0), ucReport).txtReport.Text
+        objReport.btnCreateReport.PerformClick()
         Assert.Equal(ReportData.Expected().
                          Replace(vbTab & "Box Profiles: 3", vbTab & "The RecFind2K1 Box Profile Temporary Table has been deleted since the conversion was run").
                          Replace(vbTab & "File Folders: 3", vbTab & "The RecFind2K1 File Folder Temporary Table has been deleted since the conversion was run").
                          Replace(vbTab & "File Folders: 1", vbTab & "The RecFind2K1 File Folder Temporary Table has been deleted since the conversion was run"),
-                     strReport)
+                     objReport.txtReport.Text)
 
         Database.Run(DatabaseFile, "DROP TABLE i_Database")
         Answer("btnNo")
-        CType(m_objWizard.panControl.Controls(0), ucReport).btnCreateReport.PerformClick()
-        strReport = CType(m_objWizard.panControl.Controls(0), ucReport).txtReport.Text
-        Assert.StartsWith("The RecFind2K1 temporary tables have been removed from the TORMEVEL database", strReport)
-        Assert.Contains(vbTab & "Letters Total Attachment count: 2", strReport)
+        objReport.btnCreateReport.PerformClick()
+        Assert.StartsWith("The RecFind2K1 temporary tables have been removed from the TORMEVEL database", objReport.txtReport.Text)
+        Assert.Contains(vbTab & "Letters Total Attachment count: 2", objReport.txtReport.Text)
     End Sub
 
     <Fact>
     Public Sub SaveWritesTheTextBoxToTheChosenFileAndOffersToOpenIt()
         Dim strFile As String = Path.Combine(m_objServer.DataFolder, m_strDatabase & "-report.txt")
-        Answer()
-        Connect(m_objWizard, False, m_objServer.Server, m_strDatabase, SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
-        Dim objReport As ucReport = CType(m_objWizard.panControl.Controls(0), ucReport)
+        Dim objReport As ucReport = ConnectToReport()
         objReport.SaveFileDialog1.FileName = strFile
 
         Answer("btnYes", "Save", "btnYes", "btnOK")
@@ -93,8 +90,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub PrevShowsTheConnectionInUseWhichChangeUnlocksAndUndoPutsBack()
-        Answer()
-        Connect(m_objWizard, False, m_objServer.Server, m_strDatabase, SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
+        ConnectToReport()
         Dim strConnection As String = m_objWizard.K1Database.ConnectionString
         m_objWizard.btnPrev.PerformClick()
         Dim objStep As ucConnection = CType(m_objWizard.panControl.Controls(0), ucConnection)
@@ -117,8 +113,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub DoneEndsTheWizard()
-        Answer()
-        Connect(m_objWizard, False, m_objServer.Server, m_strDatabase, SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
+        ConnectToReport()
         m_objWizard.btnDone.PerformClick()
         Assert.True(m_objWizard.IsDisposed)
     End Sub

@@ -1,29 +1,17 @@
 <Collection("SqlServer")>
 Public Class SqlServerConnectionTests
-    Implements IDisposable
+    Inherits WizardTest
 
     Private ReadOnly m_objServer As SqlServerFixture
-    Private ReadOnly m_objWizard As frmWizard = StartWizard()
     Private ReadOnly m_objStep As ucConnection = CType(m_objWizard.panControl.Controls(0), ucConnection)
 
     Public Sub New(ByVal objServer As SqlServerFixture)
         m_objServer = objServer
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        m_objWizard.Close()
-    End Sub
-
-    Private Sub Enter(ByVal strServer As String, ByVal strDatabase As String, ByVal strPassword As String)
-        m_objStep.txtServer.Text = strServer
-        m_objStep.txtDatabase.Text = strDatabase
-        m_objStep.txtUserName.Text = SqlServerFixture.cUSER
-        m_objStep.txtPassword.Text = strPassword
-    End Sub
-
     <Fact>
     Public Sub TestWithTheRightLoginSaysTheConnectionIsValid()
-        Enter(m_objServer.Server, "K1", SqlServerFixture.cPASSWORD)
+        Enter(m_objStep, m_objServer.Server, "K1", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
         Answer()
         m_objStep.btnTest.PerformClick()
         Assert.Equal("The connection is valid.", Seen.Single().Text)
@@ -31,7 +19,7 @@ Public Class SqlServerConnectionTests
 
     <Fact>
     Public Sub TestWithNoServerAsksForOne()
-        Enter("", "K1", SqlServerFixture.cPASSWORD)
+        Enter(m_objStep, "", "K1", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
         Answer()
         m_objStep.btnTest.PerformClick()
         Assert.Equal("Please enter a server.", Seen.Single().Text)
@@ -40,13 +28,13 @@ Public Class SqlServerConnectionTests
 
     <Fact>
     Public Sub TestShowsTheServersMessageAndFocusesTheFieldAtFault()
-        Enter(m_objServer.Server, "K1", "wrong")
+        Enter(m_objStep, m_objServer.Server, "K1", SqlServerFixture.cUSER, "wrong")
         Answer()
         m_objStep.btnTest.PerformClick()
         Assert.StartsWith("Login failed for user 'k1'.", Seen.Single().Text)
         Assert.Same(m_objStep.txtUserName, m_objStep.ActiveControl)
 
-        Enter(m_objServer.Server, "NoSuchDatabase", SqlServerFixture.cPASSWORD)
+        Enter(m_objStep, m_objServer.Server, "NoSuchDatabase", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
         Answer()
         m_objStep.btnTest.PerformClick()
         Assert.StartsWith("Cannot open database ""NoSuchDatabase"" requested by the login.", Seen.Single().Text)
@@ -56,7 +44,7 @@ Public Class SqlServerConnectionTests
         objFree.Start()
         Dim intPort As Integer = CType(objFree.LocalEndpoint, Net.IPEndPoint).Port
         objFree.Stop()
-        Enter("127.0.0.1," & intPort, "K1", SqlServerFixture.cPASSWORD)
+        Enter(m_objStep, "127.0.0.1," & intPort, "K1", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
         Answer()
         m_objStep.btnTest.PerformClick()
         Assert.NotEqual("The connection is valid.", Seen.Single().Text)
@@ -65,7 +53,7 @@ Public Class SqlServerConnectionTests
 
     <Fact>
     Public Sub NextHandsTheSqlServerConnectionToTheWizard()
-        Enter(m_objServer.Server, "K1", SqlServerFixture.cPASSWORD)
+        Enter(m_objStep, m_objServer.Server, "K1", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
         Answer()
         m_objWizard.btnNext.PerformClick()
         Assert.Empty(Seen)
