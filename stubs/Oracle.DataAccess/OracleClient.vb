@@ -31,8 +31,9 @@ Namespace Client
         Public Sub Open()
             Dim objParts As New DbConnectionStringBuilder()
             objParts.ConnectionString = m_strConnectionString
-            Dim strFile As String = Path.Combine(Environment.GetEnvironmentVariable("ORACLE_DATA_DIR") & "", Part(objParts, "Data Source") & ".db")
-            If Part(objParts, "Data Source").Length = 0 OrElse Not File.Exists(strFile) Then
+            Dim strService As String = Part(objParts, "Data Source")
+            Dim strFile As String = Path.Combine(Environment.GetEnvironmentVariable("ORACLE_DATA_DIR") & "", strService & ".db")
+            If strService.Length = 0 OrElse Not File.Exists(strFile) Then
                 Throw New Exception("ORA-12154: TNS:could not resolve the connect identifier specified")
             End If
             If Not String.Equals(Part(objParts, "user id"), Environment.GetEnvironmentVariable("ORACLE_USER"), StringComparison.OrdinalIgnoreCase) _

@@ -140,13 +140,9 @@ Friend Class TdsSession
             bytPassword(i) = CByte(((b << 4) Or (b >> 4)) And &HFF)
         Next
         Dim strDatabase As String = LoginText(bytLogin, 68)
-        Dim objTokens As New BinaryWriter(New MemoryStream())
 
         If Not String.Equals(strUser, LoginUser, StringComparison.OrdinalIgnoreCase) OrElse Encoding.Unicode.GetString(bytPassword) <> LoginPassword Then
-            ErrorToken(objTokens, 18456, 14, "Login failed for user '" & strUser & "'.")
-            Done(objTokens, cDONE_ERROR, 0)
-            Send(objTokens)
-            Return False
+            Return Refuse(18456, 14, "Login failed for user '" & strUser & "'.")
         End If
 
         ' A login that names no database lands in an empty master database.
@@ -156,16 +152,14 @@ Friend Class TdsSession
         Else
             strFile = Path.Combine(DataFolder, strDatabase & ".db")
             If Not File.Exists(strFile) Then
-                ErrorToken(objTokens, 4060, 11, "Cannot open database """ & strDatabase & """ requested by the login. The login failed.")
-                Done(objTokens, cDONE_ERROR, 0)
-                Send(objTokens)
-                Return False
+                Return Refuse(4060, 11, "Cannot open database """ & strDatabase & """ requested by the login. The login failed.")
             End If
         End If
         m_objDatabase = New SqliteConnection("Data Source=" & strFile)
         m_objDatabase.Open()
 
         ' ENVCHANGE: the database is now strDatabase
+        Dim objTokens As New BinaryWriter(New MemoryStream())
         Dim objBody As New BinaryWriter(New MemoryStream())
         objBody.Write(CByte(1))
         BVarChar(objBody, strDatabase)
@@ -180,6 +174,17 @@ Friend Class TdsSession
         Done(objTokens, 0, 0)
         Send(objTokens)
         Return True
+    End Function
+
+    ''' <summary>
+    ''' Sends the error that refuses the login; the session ends after it.
+    ''' </summary>
+    Private Function Refuse(ByVal intNumber As Integer, ByVal bytClass As Byte, ByVal strMessage As String) As Boolean
+        Dim objTokens As New BinaryWriter(New MemoryStream())
+        ErrorToken(objTokens, intNumber, bytClass, strMessage)
+        Done(objTokens, cDONE_ERROR, 0)
+        Send(objTokens)
+        Return False
     End Function
 
     ''' <summary>
