@@ -14,6 +14,7 @@ Public Class clsButton
 
 #Region "Mouse Events"
     Protected Overrides Sub OnMouseEnter(ByVal eventargs As System.EventArgs)
+        MyBase.OnMouseEnter(eventargs)
         MyBase.ForeColor = Color.FromArgb(249, 146, 28)
         MyBase.BackColor = Color.White
     End Sub
@@ -22,6 +23,7 @@ Public Class clsButton
     ''' Restores the constructor colours; keep both places in step.
     ''' </summary>
     Protected Overrides Sub OnMouseLeave(ByVal eventargs As System.EventArgs)
+        MyBase.OnMouseLeave(eventargs)
         MyBase.ForeColor = Color.White
         MyBase.BackColor = Color.Transparent
     End Sub

@@ -13,10 +13,12 @@ Public Class clsCheckBox
 
 #Region "Mouse Events"
     Protected Overrides Sub OnMouseEnter(ByVal eventargs As System.EventArgs)
+        MyBase.OnMouseEnter(eventargs)
         MyBase.ForeColor = Color.White
     End Sub
 
     Protected Overrides Sub OnMouseLeave(ByVal eventargs As System.EventArgs)
+        MyBase.OnMouseLeave(eventargs)
         ' Always resets to black, whatever ForeColor was set in the designer.
         MyBase.ForeColor = Color.Black
     End Sub
