@@ -1,0 +1,23 @@
+Public Class ControlTests
+    Private Shared Sub Raise(ByVal objControl As Control, ByVal strMethod As String, ByVal objArgs As EventArgs)
+        GetType(Control).GetMethod(strMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objControl, {objArgs})
+    End Sub
+
+    <Fact>
+    Public Sub HoverReachesTheHandlersOfTheButtonsAndOptions()
+        Dim objWizard As frmWizard = StartWizard()
+        Try
+            Dim objStep As ucConnection = CType(objWizard.panControl.Controls(0), ucConnection)
+            For Each objControl As Control In {objWizard.btnNext, objStep.optOracle}
+                Dim colSeen As New List(Of String)
+                AddHandler objControl.MouseEnter, Sub() colSeen.Add("Enter")
+                AddHandler objControl.MouseLeave, Sub() colSeen.Add("Leave")
+                Raise(objControl, "OnMouseEnter", EventArgs.Empty)
+                Raise(objControl, "OnMouseLeave", EventArgs.Empty)
+                Assert.Equal({"Enter", "Leave"}, colSeen)
+            Next
+        Finally
+            objWizard.Close()
+        End Try
+    End Sub
+End Class
