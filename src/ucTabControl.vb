@@ -125,8 +125,10 @@ Public Class ucTabControl
         Next x
 
         ' Painted last so its taller frame and highlight sit over the adjacent tabs.
-        TabBounds = Me.GetTabRect(SelectedIndex)
-        Me.PaintTab(SelectedIndex, objGraphics, TabBounds, objBackBrush, intLastTabX, intLastTabY)
+        If SelectedIndex >= 0 Then
+            TabBounds = Me.GetTabRect(SelectedIndex)
+            Me.PaintTab(SelectedIndex, objGraphics, TabBounds, objBackBrush, intLastTabX, intLastTabY)
+        End If
 
 
         'this is used for the light reflection above the body
@@ -150,6 +152,7 @@ Public Class ucTabControl
         ' cross them.
         objGraphics.DrawLine(New Pen(Me.m_objLightColor, 1), intLastTabX, intLastTabY - 1, TabBounds.Right, intLastTabY - 1)
         objGraphics.DrawLine(New Pen(Me.m_objLightColor2, 1), intLastTabX, intLastTabY, TabBounds.Right, intLastTabY)
+        objBackBrush.Dispose()
     End Sub
 
     ''' <summary>
@@ -239,6 +242,9 @@ Public Class ucTabControl
         stfTemp.LineAlignment = StringAlignment.Center
 
         objGraphics.DrawString(objCurrentPage.Text, fntTab, objTextBrush, sctCapt, stfTemp)
+        fntTab.Dispose()
+        objTextBrush.Dispose()
+        stfTemp.Dispose()
 
         ' Keeps the rightmost tab edge, where the page's top border begins.
         If objRect.Right > intLastTabX Then

@@ -20,4 +20,11 @@ Public Class ControlTests
             objWizard.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TabControlWithNoPagesPaints()
+        Using objTabs As New ucTabControl With {.Size = New Size(200, 100)}, objBitmap As New Bitmap(200, 100), objGraphics As Graphics = Graphics.FromImage(objBitmap)
+            Raise(objTabs, "OnPaint", New PaintEventArgs(objGraphics, objTabs.ClientRectangle))
+        End Using
+    End Sub
 End Class
