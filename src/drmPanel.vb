@@ -20,9 +20,12 @@ Public Class drmPanel
 
 #Region " On Paint "
     Protected Overloads Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+        MyBase.OnPaint(e)
         Dim objGraphics As Graphics = e.Graphics
         ' A 2-pixel black pen drawn around DisplayRectangle.
-        objGraphics.DrawRectangle(New Pen(Color.Black, 2), Me.DisplayRectangle)
+        Using objPen As New Pen(Color.Black, 2)
+            objGraphics.DrawRectangle(objPen, Me.DisplayRectangle)
+        End Using
     End Sub
 #End Region
 
