@@ -263,6 +263,8 @@ Partial Friend Class ucTitleBar
         ' With no icon image, the icon strip is hidden so the title starts at the left edge.
         If picIcon.Image Is Nothing Then
             panIcon.Visible = False
+        Else
+            panIcon.Visible = True
         End If
 
         If m_blnUseMinimize Then
