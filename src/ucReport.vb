@@ -405,11 +405,11 @@ Public Class ucReport
             ' SaveFileDialog1 is a SaveFileDialog component.
             If Me.SaveFileDialog1.ShowDialog() = DialogResult.OK Then
                 ' Save the text in the TextBox to the file.
-                Dim sw As StreamWriter = New StreamWriter(Me.SaveFileDialog1.FileName, False)
-                ' The text box contents are written rather than m_strReport, so any edits the user
-                ' made in the box end up in the file.
-                sw.Write(Me.txtReport.Text)
-                sw.Close()
+                Using sw As StreamWriter = New StreamWriter(Me.SaveFileDialog1.FileName, False)
+                    ' The text box contents are written rather than m_strReport, so any edits the user
+                    ' made in the box end up in the file.
+                    sw.Write(Me.txtReport.Text)
+                End Using
 
                 If K1MsgBox("Would you like to open the saved file?", False, frmMessageBox.enumMessageBoxType.YESNO, Nothing, ContentAlignment.MiddleCenter) = frmMessageBox.enumMessageBoxResult.YES Then
 
@@ -419,7 +419,7 @@ Public Class ucReport
 
             End If
         Catch ex As Exception
-
+            K1MsgBox("An error occurred while saving the report:" & vbCrLf & vbCrLf & ex.Message, False, frmMessageBox.enumMessageBoxType.OK, Nothing, ContentAlignment.MiddleCenter)
         End Try
 
 
