@@ -24,10 +24,9 @@ Public Class clsDB_Oracle
         Dim objOleDataAdapter As OracleDataAdapter
 
         Try
-            ' remove [ ] before using it in oracle..
-            strSQL = strSQL.Replace("[", "").Replace("]", "")
+            ' remove [ ] outside string literals before using it in oracle..
+            strSQL = System.Text.RegularExpressions.Regex.Replace(strSQL, "('[^']*')|[\[\]]", "$1")
 
-            ' Brackets are removed everywhere in the text, including inside string literals.
             ' CreateOracleConnection returns the connection closed.
             objOracleConnection = CreateOracleConnection(m_strConnectionString)
 
@@ -60,8 +59,8 @@ Public Class clsDB_Oracle
         Dim intRecordCount As Integer
 
         Try
-            ' remove [ ] before using it in oracle..
-            strSQL = strSQL.Replace("[", "").Replace("]", "")
+            ' remove [ ] outside string literals before using it in oracle..
+            strSQL = System.Text.RegularExpressions.Regex.Replace(strSQL, "('[^']*')|[\[\]]", "$1")
 
             objOracleConnection = CreateOracleConnection(m_strConnectionString)
 
@@ -100,14 +99,17 @@ Public Class clsDB_Oracle
         objOracleConnection = New OracleConnection(strConnectionString)
         objOracleConnection.Open()
 
-        ' set the oracle to ANSI so that sql below works as it does in SQL server
-        objOracleCommand = New OracleCommand("ALTER SESSION SET NLS_COMP = ANSI", objOracleConnection)
-        objOracleCommand.ExecuteNonQuery()
-        ' With NLS_COMP set to ANSI, BINARY_CI makes comparisons and ORDER BY case-insensitive
-        ' in this session.
-        objOracleCommand = New OracleCommand("ALTER SESSION SET NLS_SORT = BINARY_CI", objOracleConnection)
-        objOracleCommand.ExecuteNonQuery()
-        objOracleConnection.Close()
+        Try
+            ' set the oracle to ANSI so that sql below works as it does in SQL server
+            objOracleCommand = New OracleCommand("ALTER SESSION SET NLS_COMP = ANSI", objOracleConnection)
+            objOracleCommand.ExecuteNonQuery()
+            ' With NLS_COMP set to ANSI, BINARY_CI makes comparisons and ORDER BY case-insensitive
+            ' in this session.
+            objOracleCommand = New OracleCommand("ALTER SESSION SET NLS_SORT = BINARY_CI", objOracleConnection)
+            objOracleCommand.ExecuteNonQuery()
+        Finally
+            objOracleConnection.Close()
+        End Try
         Return objOracleConnection
 
     End Function
