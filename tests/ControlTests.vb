@@ -1,8 +1,4 @@
 Public Class ControlTests
-    Private Shared Sub Raise(ByVal objControl As Control, ByVal strMethod As String, ByVal objArgs As EventArgs)
-        GetType(Control).GetMethod(strMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objControl, {objArgs})
-    End Sub
-
     <Fact>
     Public Sub HoverReachesTheHandlersOfTheButtonsAndOptions()
         Dim objWizard As frmWizard = StartWizard()

@@ -87,6 +87,13 @@ Public Module Prompts
     End Sub
 
     Public Sub ClickPicture(ByVal objPicture As PictureBox)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objPicture, {EventArgs.Empty})
+        Raise(objPicture, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Calls a control's own protected On... method, as the mouse would.
+    ''' </summary>
+    Public Sub Raise(ByVal objControl As Control, ByVal strMethod As String, ByVal objArgs As EventArgs)
+        GetType(Control).GetMethod(strMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objControl, {objArgs})
     End Sub
 End Module
