@@ -34,9 +34,7 @@ Public Class clsButton
         MyBase.FlatStyle = Windows.Forms.FlatStyle.Flat
         MyBase.ForeColor = Color.White
         MyBase.BackColor = Color.Transparent
-        Dim myfontstyle As New FontStyle()
-        myfontstyle = FontStyle.Bold
-        MyBase.Font = New Font("Arial", 9, myfontstyle)
+        MyBase.Font = New Font("Arial", 9, FontStyle.Bold)
     End Sub
 #End Region
 

@@ -27,9 +27,7 @@ Public Class clsCheckBox
 #Region "Constructor"
     Public Sub New()
         MyBase.FlatStyle = Windows.Forms.FlatStyle.Flat
-        Dim myfontstyle As New FontStyle()
-        myfontstyle = FontStyle.Bold
-        MyBase.Font = New Font("Arial", 9, myfontstyle)
+        MyBase.Font = New Font("Arial", 9, FontStyle.Bold)
     End Sub
 #End Region
 

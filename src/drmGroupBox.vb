@@ -13,9 +13,7 @@ Public Class drmGroupBox
 #Region " Constructor "
     Public Sub New()
         MyBase.New()
-        Dim myfontstyle As New FontStyle()
-        myfontstyle = FontStyle.Bold
-        MyBase.Font = New Font("Arial", 9, myfontstyle)
+        MyBase.Font = New Font("Arial", 9, FontStyle.Bold)
     End Sub
 #End Region
 

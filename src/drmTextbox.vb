@@ -15,9 +15,7 @@ Public Class drmTextbox
     Public Sub New()
         MyBase.New()
         MyBase.BorderStyle = BorderStyle.FixedSingle
-        Dim myfontstyle As New FontStyle()
-        myfontstyle = FontStyle.Bold
-        MyBase.Font = New Font("Arial", 9, myfontstyle)
+        MyBase.Font = New Font("Arial", 9, FontStyle.Bold)
     End Sub
 #End Region
 
