@@ -59,7 +59,6 @@ Partial Public Class frmWizard
 
         Try
             UcTitleBar1.Title = "TORMEVEL Recfind2K1 Report Module 1.4"
-            Dim lngStartTime As DateTime = Now
 
             ' Load the steps into the form
 

@@ -91,10 +91,6 @@ Public Class ucConnection
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim strServer As String = ""
-            Dim strDatabase As String = ""
-            Dim intPort As Integer = Integer.MinValue
-
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
