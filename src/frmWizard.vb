@@ -58,7 +58,7 @@ Partial Public Class frmWizard
     Private Sub frmWizard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
-            UcTitleBar1.Title = "TORMEVEL Recfind2K1 Report Module 1.4"
+            UcTitleBar1.Title = cAPPNAME & " " & cVERSION
 
             ' Load the steps into the form
 
