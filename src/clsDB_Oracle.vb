@@ -21,7 +21,7 @@ Public Class clsDB_Oracle
         Dim objDataSet As DataSet
         Dim objOracleConnection As OracleConnection
         Dim objOracleCommand As OracleCommand
-        Dim objOleDataAdapter As OracleDataAdapter
+        Dim objOracleDataAdapter As OracleDataAdapter
 
         Try
             ' remove [ ] outside string literals before using it in oracle..
@@ -33,14 +33,14 @@ Public Class clsDB_Oracle
             objOracleCommand = New OracleCommand(strSQL, objOracleConnection)
             objOracleCommand.CommandTimeout = clsDatabaseBase.m_cCOMMAND_TIMEOUT
 
-            objOleDataAdapter = New OracleDataAdapter()
-            objOleDataAdapter.SelectCommand = objOracleCommand
+            objOracleDataAdapter = New OracleDataAdapter()
+            objOracleDataAdapter.SelectCommand = objOracleCommand
 
             objDataSet = New System.Data.DataSet()
             ' Fill opens the closed connection and closes it again when it finishes.
-            objOleDataAdapter.Fill(objDataSet, "TheDataTable")
-            objOleDataAdapter.SelectCommand.Dispose()
-            objOleDataAdapter.Dispose()
+            objOracleDataAdapter.Fill(objDataSet, "TheDataTable")
+            objOracleDataAdapter.SelectCommand.Dispose()
+            objOracleDataAdapter.Dispose()
             objOracleCommand.Dispose()
             GC.Collect()
 

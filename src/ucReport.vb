@@ -197,11 +197,11 @@ Public Class ucReport
 
             ' This count has no database filter; it covers every database, which is why it sits
             ' under the shared heading before the per-database loop.
-            Dim strProfileCount As String = "SELECT Count(" & _
-                                             MainForm.K1Database.SQLWord("ID") & _
-                                             ") FROM i_Box"
+            Dim strSQL As String = "SELECT Count(" & _
+                                    MainForm.K1Database.SQLWord("ID") & _
+                                    ") FROM i_Box"
 
-            Dim lngProfileCount As Integer = MainForm.K1Database.GetRecordCount(strProfileCount)
+            Dim lngProfileCount As Integer = MainForm.K1Database.GetRecordCount(strSQL)
 
             m_strReport = m_strReport & vbTab & ("Box Profiles: " & lngProfileCount) & vbCrLf
         Catch ex As Exception
@@ -218,9 +218,9 @@ Public Class ucReport
                                     ") FROM i_FileFolder WHERE RecFindDatabase = '" & _
                                     clsDatabaseBase.SQLString(strDB) & "'"
 
-            Dim lngProfileCount As Integer = MainForm.K1Database.GetRecordCount(strSQL)
+            Dim lngFileFolderCount As Integer = MainForm.K1Database.GetRecordCount(strSQL)
 
-            m_strReport = m_strReport & vbTab & "File Folders: " & lngProfileCount & vbCrLf
+            m_strReport = m_strReport & vbTab & "File Folders: " & lngFileFolderCount & vbCrLf
 
         Catch ex As Exception
             'Just catch the error and don't display the count
@@ -275,9 +275,9 @@ Public Class ucReport
                                     ") FROM i_Version WHERE RecFindDatabase = '" & _
                                     clsDatabaseBase.SQLString(strDB) & "'"
 
-            Dim lngProfileCount As Integer = MainForm.K1Database.GetRecordCount(strSQL)
+            Dim lngAttachmentCount As Integer = MainForm.K1Database.GetRecordCount(strSQL)
 
-            m_strReport = m_strReport & vbTab & ("Total Attachments: " & lngProfileCount) & vbCrLf
+            m_strReport = m_strReport & vbTab & ("Total Attachments: " & lngAttachmentCount) & vbCrLf
         Catch ex As Exception
             'Just catch the error and don't display the count
             m_strReport = m_strReport & vbTab & "The RecFind2K1 Version Temporary Table has been deleted since the conversion was run." & vbCrLf

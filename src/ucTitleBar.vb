@@ -114,7 +114,7 @@ Partial Friend Class ucTitleBar
             ' Releasing the capture the label took on mouse-down, then posing as a left click
             ' on the parent's caption, lets Windows run its own drag-to-move loop for the
             ' parent form.
-            SendMessage(ParentForm.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0L)
+            SendMessage(ParentForm.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
         End If
     End Sub
 
@@ -130,10 +130,10 @@ Partial Friend Class ucTitleBar
 
         ' The Static flag keeps a TextChanged raised from inside this handler from running the
         ' body again.
-        Static blnStatic As Boolean
+        Static blnChanging As Boolean
 
-        If blnStatic = False Then
-            blnStatic = True
+        If blnChanging = False Then
+            blnChanging = True
 
             lblTitle.Text = lblTitle.Text
 
@@ -143,7 +143,7 @@ Partial Friend Class ucTitleBar
                 SetWindowText(ParentForm.Handle.ToInt32, lblTitle.Text)
 
             End If
-            blnStatic = False
+            blnChanging = False
         End If
 
     End Sub
