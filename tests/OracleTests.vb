@@ -9,13 +9,6 @@ Public Class OracleTests
         m_objOracle = objOracle
     End Sub
 
-    Private Function TestShows(ByVal strService As String, ByVal strPassword As String) As String
-        Enter(m_objStep, strService, "", OracleFixture.cUSER, strPassword)
-        Answer()
-        m_objStep.btnTest.PerformClick()
-        Return Seen.Single().Text
-    End Function
-
     <Fact>
     Public Sub ChoosingOracleAsksForAServiceInCapitals()
         m_objStep.optOracle.PerformClick()
@@ -33,16 +26,16 @@ Public Class OracleTests
     <Fact>
     Public Sub TestWithTheRightLoginSaysTheConnectionIsValid()
         m_objStep.optOracle.PerformClick()
-        Assert.Equal("The connection is valid.", TestShows("K1", OracleFixture.cPASSWORD))
+        Assert.Equal("The connection is valid.", TestShows(m_objStep, "K1", "", OracleFixture.cUSER, OracleFixture.cPASSWORD))
     End Sub
 
     <Fact>
     Public Sub TestReportsAMissingServiceAndAWrongLogin()
         m_objStep.optOracle.PerformClick()
-        Assert.Equal("Please enter a service.", TestShows("", OracleFixture.cPASSWORD))
+        Assert.Equal("Please enter a service.", TestShows(m_objStep, "", "", OracleFixture.cUSER, OracleFixture.cPASSWORD))
         Assert.Same(m_objStep.txtServer, m_objStep.ActiveControl)
-        Assert.StartsWith("ORA-01017", TestShows("K1", "wrong"))
-        Assert.StartsWith("ORA-12154", TestShows("NOSUCHSERVICE", OracleFixture.cPASSWORD))
+        Assert.StartsWith("ORA-01017", TestShows(m_objStep, "K1", "", OracleFixture.cUSER, "wrong"))
+        Assert.StartsWith("ORA-12154", TestShows(m_objStep, "NOSUCHSERVICE", "", OracleFixture.cUSER, OracleFixture.cPASSWORD))
     End Sub
 
     <Fact>

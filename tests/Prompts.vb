@@ -41,6 +41,16 @@ Public Module Prompts
     End Sub
 
     ''' <summary>
+    ''' Fills in the connection step, presses Test and returns the one message that it shows.
+    ''' </summary>
+    Public Function TestShows(ByVal objStep As ucConnection, ByVal strServer As String, ByVal strDatabase As String, ByVal strUser As String, ByVal strPassword As String) As String
+        Enter(objStep, strServer, strDatabase, strUser, strPassword)
+        Answer()
+        objStep.btnTest.PerformClick()
+        Return Seen.Single().Text
+    End Function
+
+    ''' <summary>
     ''' Fills in the connection step as a user would and presses Next.
     ''' </summary>
     Public Sub Connect(ByVal objWizard As frmWizard, ByVal blnOracle As Boolean, ByVal strServer As String, ByVal strDatabase As String, ByVal strUser As String, ByVal strPassword As String)

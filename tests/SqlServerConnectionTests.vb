@@ -11,44 +11,30 @@ Public Class SqlServerConnectionTests
 
     <Fact>
     Public Sub TestWithTheRightLoginSaysTheConnectionIsValid()
-        Enter(m_objStep, m_objServer.Server, "K1", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
-        Answer()
-        m_objStep.btnTest.PerformClick()
-        Assert.Equal("The connection is valid.", Seen.Single().Text)
+        Assert.Equal("The connection is valid.", TestShows(m_objStep, m_objServer.Server, "K1", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD))
     End Sub
 
     <Fact>
     Public Sub TestWithNoServerAsksForOne()
-        Enter(m_objStep, "", "K1", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
-        Answer()
-        m_objStep.btnTest.PerformClick()
-        Assert.Equal("Please enter a server.", Seen.Single().Text)
+        Assert.Equal("Please enter a server.", TestShows(m_objStep, "", "K1", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD))
         Assert.Same(m_objStep.txtServer, m_objStep.ActiveControl)
     End Sub
 
     <Fact>
     Public Sub TestShowsTheServersMessageAndFocusesTheFieldAtFault()
-        Enter(m_objStep, m_objServer.Server, "K1", SqlServerFixture.cUSER, "wrong")
-        Answer()
-        m_objStep.btnTest.PerformClick()
-        Assert.StartsWith("Login failed for user 'k1'.", Seen.Single().Text)
+        Assert.StartsWith("Login failed for user 'k1'.", TestShows(m_objStep, m_objServer.Server, "K1", SqlServerFixture.cUSER, "wrong"))
         Assert.Same(m_objStep.txtUserName, m_objStep.ActiveControl)
 
-        Enter(m_objStep, m_objServer.Server, "NoSuchDatabase", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
-        Answer()
-        m_objStep.btnTest.PerformClick()
-        Assert.StartsWith("Cannot open database ""NoSuchDatabase"" requested by the login.", Seen.Single().Text)
+        Assert.StartsWith("Cannot open database ""NoSuchDatabase"" requested by the login.", TestShows(m_objStep, m_objServer.Server, "NoSuchDatabase", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD))
         Assert.Same(m_objStep.txtDatabase, m_objStep.ActiveControl)
 
         Dim objFree As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         objFree.Start()
         Dim intPort As Integer = CType(objFree.LocalEndpoint, Net.IPEndPoint).Port
         objFree.Stop()
-        Enter(m_objStep, "127.0.0.1," & intPort, "K1", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
-        Answer()
-        m_objStep.btnTest.PerformClick()
-        Assert.NotEqual("The connection is valid.", Seen.Single().Text)
-        Assert.NotEmpty(Seen.Single().Text)
+        Dim strShown As String = TestShows(m_objStep, "127.0.0.1," & intPort, "K1", SqlServerFixture.cUSER, SqlServerFixture.cPASSWORD)
+        Assert.NotEqual("The connection is valid.", strShown)
+        Assert.NotEmpty(strShown)
     End Sub
 
     <Fact>
